@@ -28,22 +28,34 @@ Public Class GuardBuferCleaner
     End Sub
 
     Private Sub ButtonClean_Click(sender As System.Object, e As System.EventArgs) Handles ButtonClean.Click
-        Clipboard.Clear()
+        Try
+            Clipboard.Clear()
+        Catch ex As System.Runtime.InteropServices.ExternalException
+            ' Another application holds the clipboard open; the status line still shows it occupied.
+        End Try
     End Sub
 
     Private Sub TimerBuf_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerBuf.Tick
         ' Only these four formats count; a clipboard holding any other format is reported as
         ' empty.
-        If (Clipboard.ContainsText = 0 And Clipboard.ContainsFileDropList = 0 And Clipboard.ContainsImage = 0 And Clipboard.ContainsAudio = 0) Then
-            LabelText2.Text = "Буфер обмена пуст!"
-        Else
-            LabelText2.Text = "Буфер обмена занят!"
-        End If
+        Try
+            If (Clipboard.ContainsText = 0 And Clipboard.ContainsFileDropList = 0 And Clipboard.ContainsImage = 0 And Clipboard.ContainsAudio = 0) Then
+                LabelText2.Text = "Буфер обмена пуст!"
+            Else
+                LabelText2.Text = "Буфер обмена занят!"
+            End If
+        Catch ex As System.Runtime.InteropServices.ExternalException
+            ' Another application holds the clipboard open; the next tick reads it again.
+        End Try
         TimerBuf.Start()
     End Sub
 
     Private Sub TimerClean_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerClean.Tick
-        Clipboard.Clear()
+        Try
+            Clipboard.Clear()
+        Catch ex As System.Runtime.InteropServices.ExternalException
+            ' Another application holds the clipboard open; the next tick clears it.
+        End Try
         TimerClean.Start()
     End Sub
 
