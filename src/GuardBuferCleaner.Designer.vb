@@ -28,7 +28,7 @@ Partial Class GuardBuferCleaner
         Me.LabelText1 = New System.Windows.Forms.Label()
         Me.LabelText2 = New System.Windows.Forms.Label()
         Me.LabelText3 = New System.Windows.Forms.Label()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.ButtonAbout = New System.Windows.Forms.Button()
         Me.ComboBoxTime = New System.Windows.Forms.ComboBox()
         Me.TimerBuf = New System.Windows.Forms.Timer(Me.components)
         Me.TimerClean = New System.Windows.Forms.Timer(Me.components)
@@ -76,17 +76,17 @@ Partial Class GuardBuferCleaner
         Me.LabelText3.TabIndex = 3
         Me.LabelText3.Text = "© GarlaRio. Все права защищены."
         '
-        'Button2
+        'ButtonAbout
         '
-        Me.Button2.BackColor = System.Drawing.Color.Bisque
-        Me.Button2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button2.Location = New System.Drawing.Point(307, 69)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(23, 20)
-        Me.Button2.TabIndex = 4
-        Me.Button2.Text = " i"
-        Me.Button2.TextAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.Button2.UseVisualStyleBackColor = False
+        Me.ButtonAbout.BackColor = System.Drawing.Color.Bisque
+        Me.ButtonAbout.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.ButtonAbout.Location = New System.Drawing.Point(307, 69)
+        Me.ButtonAbout.Name = "ButtonAbout"
+        Me.ButtonAbout.Size = New System.Drawing.Size(23, 20)
+        Me.ButtonAbout.TabIndex = 4
+        Me.ButtonAbout.Text = " i"
+        Me.ButtonAbout.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.ButtonAbout.UseVisualStyleBackColor = False
         '
         'ComboBoxTime
         '
@@ -126,7 +126,7 @@ Partial Class GuardBuferCleaner
         Me.ClientSize = New System.Drawing.Size(345, 95)
         Me.Controls.Add(Me.ButtonDonate)
         Me.Controls.Add(Me.ComboBoxTime)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.ButtonAbout)
         Me.Controls.Add(Me.LabelText3)
         Me.Controls.Add(Me.LabelText2)
         Me.Controls.Add(Me.LabelText1)
@@ -145,7 +145,7 @@ Partial Class GuardBuferCleaner
     Friend WithEvents LabelText1 As System.Windows.Forms.Label
     Friend WithEvents LabelText2 As System.Windows.Forms.Label
     Friend WithEvents LabelText3 As System.Windows.Forms.Label
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonAbout As System.Windows.Forms.Button
     Friend WithEvents ComboBoxTime As System.Windows.Forms.ComboBox
     Friend WithEvents TimerBuf As System.Windows.Forms.Timer
     Friend WithEvents TimerClean As System.Windows.Forms.Timer

@@ -76,7 +76,7 @@ Public Class GuardBuferCleaner
         TimerClean.Start()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub ButtonAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAbout.Click
         About.Show()
     End Sub
 

@@ -86,11 +86,11 @@ Public Class GuardBuferCleanerTests
     <Fact>
     Public Sub InfoButtonOpensAboutAgainAfterItIsClosed()
         Using form = ShownForm()
-            form.Button2.PerformClick()
+            form.ButtonAbout.PerformClick()
             Dim about = Application.OpenForms.OfType(Of About)().Single()
             about.Close()
             Assert.Empty(Application.OpenForms.OfType(Of About)())
-            form.Button2.PerformClick()
+            form.ButtonAbout.PerformClick()
             Assert.Single(Application.OpenForms.OfType(Of About)())
         End Using
     End Sub
