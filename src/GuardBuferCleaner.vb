@@ -39,7 +39,7 @@ Public Class GuardBuferCleaner
         ' Only these four formats count; a clipboard holding any other format is reported as
         ' empty.
         Try
-            If (Clipboard.ContainsText = 0 And Clipboard.ContainsFileDropList = 0 And Clipboard.ContainsImage = 0 And Clipboard.ContainsAudio = 0) Then
+            If (Not Clipboard.ContainsText And Not Clipboard.ContainsFileDropList And Not Clipboard.ContainsImage And Not Clipboard.ContainsAudio) Then
                 LabelText2.Text = "Буфер обмена пуст!"
             Else
                 LabelText2.Text = "Буфер обмена занят!"
